@@ -1,0 +1,39 @@
+Imports System.IO
+Public Class Note5_startUp
+    Dim q As Short = 0
+    Dim dirURL As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note"
+    Dim optionURL As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\option.ini"
+    Dim noteURL As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\note.ini"
+    Private Sub Note5_startUp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        If My.Computer.FileSystem.DirectoryExists(dirURL) Then
+        Else
+            ' The folder must exist before the files below are opened for output.
+            My.Computer.FileSystem.CreateDirectory(dirURL)
+        End If
+        If My.Computer.FileSystem.FileExists(optionURL) Then
+        Else
+            FileOpen(1, optionURL, OpenMode.Output)
+            Print(1, 0 & ";" & 0 & ";" & "192, 192, 0" & ";" & "255, 255, 192" & ";" & "新細明體, 0, 15;")
+            FileClose(1)
+        End If
+        If My.Computer.FileSystem.FileExists(noteURL) Then
+        Else
+            FileOpen(1, noteURL, OpenMode.Output)
+            Print(1, "")
+            FileClose(1)
+        End If
+    End Sub
+
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        q += 2
+        ' Opacity reaches 1 at q = 100; ticks from there to 130 hold the splash fully visible
+        ' before the main window opens, about 65 ticks in all.
+        If q >= 130 Then
+            Note5_Main.Show()
+            Me.Close()
+        Else
+            Me.Opacity = q / 100
+            Me.Refresh()
+        End If
+    End Sub
+End Class
