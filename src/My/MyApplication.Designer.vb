@@ -17,7 +17,7 @@ Namespace My
         
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = My.Forms.Alert
+            Me.MainForm = My.Forms.Note5_startUp
         End Sub
     End Class
 End Namespace
