@@ -139,9 +139,13 @@ Public Class Note5_Main
 
         '字串讀取
         Dim labels(chk.Length - 2) As Label
+        For Each old As Label In Controls.OfType(Of Label)().Where(Function(l) l.Name.StartsWith("note")).ToArray()
+            old.Dispose()
+        Next
         For c As Integer = 0 To chk.Length - 2 Step 1
             labels(c) = Controls("note" & c)
             labels(c) = New Label
+            labels(c).Name = "note" & c
             Me.Controls.Add(labels(c))
             Dim style As FontStyle
             ' The style field is a number turned into FontStyle, e.g. "1" gives Bold.

@@ -53,7 +53,7 @@ Public Class NoteTests
     End Sub
 
     Private Shared Function NoteLabels(main As Form) As String()
-        Return main.Controls.OfType(Of Label)().Where(Function(l) l.Name = "").Select(Function(l) l.Text).ToArray()
+        Return main.Controls.OfType(Of Label)().Where(Function(l) l.Name.StartsWith("note")).Select(Function(l) l.Text).ToArray()
     End Function
 
     <Fact>
@@ -110,7 +110,8 @@ Public Class NoteTests
         Answer("call mom")
         Raise(main.btn_add, "OnClick", EventArgs.Empty)
         Assert.Equal("buy milk;call mom;", File.ReadAllText(DataFile("note.ini")))
-        Assert.Contains("call mom", NoteLabels(main))
+        ' The labels of the earlier list are gone, not stacked under the new ones.
+        Assert.Equal({"buy milk", "call mom"}, NoteLabels(main))
 
         Answer("")
         Raise(main.btn_add, "OnClick", EventArgs.Empty)
