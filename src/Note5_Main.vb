@@ -39,11 +39,11 @@ Public Class Note5_Main
         '載入設定檔
         Dim filename As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\option.ini"
         Dim res(4) As String 'location.x,location.y,body.backcolor,form.backcolor,body.font
-        Dim strPath As String
-        strPath = My.Computer.FileSystem.ReadAllText(filename, System.Text.Encoding.Default)
+        Dim optionText As String
+        optionText = My.Computer.FileSystem.ReadAllText(filename, System.Text.Encoding.Default)
         ' The options file holds x;y;bar colour;window colour;font. Each colour is either one
         ' colour name or R,G,B.
-        res = strPath.Split(";")
+        res = optionText.Split(";")
         Location = New Point(res(0), res(1))
         btn_ReFresh.PerformClick()
     End Sub
@@ -73,17 +73,17 @@ Public Class Note5_Main
             '若輸入為空則不寫入
         Else
             Dim notefile As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\note.ini"
-            Dim chk(0) As String
-            Dim strPath As String
-            strPath = My.Computer.FileSystem.ReadAllText(notefile, System.Text.Encoding.Default)
-            chk = strPath.Split(";")
+            Dim notes(0) As String
+            Dim noteText As String
+            noteText = My.Computer.FileSystem.ReadAllText(notefile, System.Text.Encoding.Default)
+            notes = noteText.Split(";")
             '寫入
             FileOpen(1, notefile, OpenMode.Output) '為了不讓分割時把最後一個空白段取出陣列所以開啟檔案  
             ' The file always ends with ";", so Split leaves an empty last element; stopping at
             ' Length - 2 rewrites only the real notes. Example: "a;b;" splits into "a", "b", ""
             ' and the loop writes back "a;b;".
-            For x As Integer = 0 To chk.Length - 2 Step 1
-                Print(1, (chk(x)) + ";")
+            For x As Integer = 0 To notes.Length - 2 Step 1
+                Print(1, (notes(x)) + ";")
             Next
 
             ' The new note also ends with ";", which keeps that rule for the next read.
@@ -102,12 +102,12 @@ Public Class Note5_Main
         Dim filename As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\option.ini"
         Dim notefile As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\note.ini"
         Dim res(4) As String 'location.x,location.y,body.backcolor,form.backcolor,body.font
-        Dim chk(0) As String
-        Dim strPath As String, strPat As String
-        strPath = My.Computer.FileSystem.ReadAllText(filename, System.Text.Encoding.Default)
-        strPat = My.Computer.FileSystem.ReadAllText(notefile, System.Text.Encoding.Default)
-        res = strPath.Split(";")
-        chk = strPat.Split(";")
+        Dim notes(0) As String
+        Dim optionText As String, noteText As String
+        optionText = My.Computer.FileSystem.ReadAllText(filename, System.Text.Encoding.Default)
+        noteText = My.Computer.FileSystem.ReadAllText(notefile, System.Text.Encoding.Default)
+        res = optionText.Split(";")
+        notes = noteText.Split(";")
         Dim colorbk(2) As String
         Dim colorfm(2) As String
         colorbk = res(2).Split(",")
@@ -138,11 +138,11 @@ Public Class Note5_Main
         End If
 
         '字串讀取
-        Dim labels(chk.Length - 2) As Label
+        Dim labels(notes.Length - 2) As Label
         For Each old As Label In Controls.OfType(Of Label)().Where(Function(l) l.Name.StartsWith("note")).ToArray()
             old.Dispose()
         Next
-        For c As Integer = 0 To chk.Length - 2 Step 1
+        For c As Integer = 0 To notes.Length - 2 Step 1
             labels(c) = Controls("note" & c)
             labels(c) = New Label
             labels(c).Name = "note" & c
@@ -156,18 +156,18 @@ Public Class Note5_Main
             labels(c).AutoSize = False
             labels(c).Size = New Point(220, 20)
             labels(c).Font = New Font(fontset(0), CInt(fontset(2)), style)
-            labels(c).Text = chk(c)
+            labels(c).Text = notes(c)
         Next
         '動態改變視窗長度
-        If chk.Length - 1 <= 5 Then
+        If notes.Length - 1 <= 5 Then
             Me.Size = New Point(230, 210)
         Else
-            If (CInt(chk.Length) * 35) + 5 > My.Computer.Screen.Bounds.Height Then
+            If (CInt(notes.Length) * 35) + 5 > My.Computer.Screen.Bounds.Height Then
                 Me.Size = New Point(230, (My.Computer.Screen.Bounds.Height - 100))
                 btn_close.Location = New Point(190, 8)
             Else
                 ' Example: 7 notes give Length 8, so the height is 8 * 35 + 5 = 285.
-                Me.Size = New Point(230, (CInt(chk.Length) * 35) + 5)
+                Me.Size = New Point(230, (CInt(notes.Length) * 35) + 5)
             End If
         End If
         '字型校正
