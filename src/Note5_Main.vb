@@ -162,12 +162,12 @@ Public Class Note5_Main
         If notes.Length - 1 <= 5 Then
             Me.Size = New Point(230, 210)
         Else
-            If (CInt(notes.Length) * 35) + 5 > My.Computer.Screen.Bounds.Height Then
+            If (notes.Length * 35) + 5 > My.Computer.Screen.Bounds.Height Then
                 Me.Size = New Point(230, (My.Computer.Screen.Bounds.Height - 100))
                 btn_close.Location = New Point(190, 8)
             Else
                 ' Example: 7 notes give Length 8, so the height is 8 * 35 + 5 = 285.
-                Me.Size = New Point(230, (CInt(notes.Length) * 35) + 5)
+                Me.Size = New Point(230, (notes.Length * 35) + 5)
             End If
         End If
         '字型校正
