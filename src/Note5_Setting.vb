@@ -1,8 +1,8 @@
 Public Class Note5_Setting
-    Dim optionURL As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\option.ini"
+    Dim optionPath As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\option.ini"
     Private Sub Note5_Setting_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim res(4) As String 'location.x,location.y,body.backcolor,form.backcolor,body.font
-        res = My.Computer.FileSystem.ReadAllText(optionURL, System.Text.Encoding.Default).Split(";")
+        res = My.Computer.FileSystem.ReadAllText(optionPath, System.Text.Encoding.Default).Split(";")
         txt_x.Text = res(0)
         txt_y.Text = res(1)
         txt_bar.Text = res(2)
@@ -11,7 +11,7 @@ Public Class Note5_Setting
     End Sub
 
     Private Sub btn_settingSure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_settingSure.Click
-        FileOpen(1, optionURL, OpenMode.Output)
+        FileOpen(1, optionPath, OpenMode.Output)
         Print(1, txt_x.Text & ";" & txt_y.Text & ";" & txt_bar.Text & ";" & txt_form.Text & ";" & txt_font.Text & ";")
         FileClose(1)
         Note5_Main.Close()

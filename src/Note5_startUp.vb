@@ -1,24 +1,24 @@
 Imports System.IO
 Public Class Note5_startUp
     Dim q As Short = 0
-    Dim dirURL As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note"
-    Dim optionURL As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\option.ini"
-    Dim noteURL As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\note.ini"
+    Dim dirPath As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note"
+    Dim optionPath As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\option.ini"
+    Dim notePath As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\note.ini"
     Private Sub Note5_startUp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If My.Computer.FileSystem.DirectoryExists(dirURL) Then
+        If My.Computer.FileSystem.DirectoryExists(dirPath) Then
         Else
             ' The folder must exist before the files below are opened for output.
-            My.Computer.FileSystem.CreateDirectory(dirURL)
+            My.Computer.FileSystem.CreateDirectory(dirPath)
         End If
-        If My.Computer.FileSystem.FileExists(optionURL) Then
+        If My.Computer.FileSystem.FileExists(optionPath) Then
         Else
-            FileOpen(1, optionURL, OpenMode.Output)
+            FileOpen(1, optionPath, OpenMode.Output)
             Print(1, 0 & ";" & 0 & ";" & "192, 192, 0" & ";" & "255, 255, 192" & ";" & "新細明體, 0, 15;")
             FileClose(1)
         End If
-        If My.Computer.FileSystem.FileExists(noteURL) Then
+        If My.Computer.FileSystem.FileExists(notePath) Then
         Else
-            FileOpen(1, noteURL, OpenMode.Output)
+            FileOpen(1, notePath, OpenMode.Output)
             Print(1, "")
             FileClose(1)
         End If
