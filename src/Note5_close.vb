@@ -1,12 +1,12 @@
 Public Class Note5_close
-    Dim q As Short = 100
+    Dim fadePercent As Short = 100
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        q -= 2
+        fadePercent -= 2
         ' Fades out as the splash fades in; this is the last form, so closing it ends the program.
-        If q <= 0 Then
+        If fadePercent <= 0 Then
             Me.Close()
         Else
-            Me.Opacity = q / 100
+            Me.Opacity = fadePercent / 100
             Me.Refresh()
         End If
     End Sub

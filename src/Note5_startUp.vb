@@ -1,6 +1,6 @@
 Imports System.IO
 Public Class Note5_startUp
-    Dim q As Short = 0
+    Dim fadePercent As Short = 0
     Dim dirPath As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note"
     Dim optionPath As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\option.ini"
     Dim notePath As String = Environ("SystemDrive") & "\Users\" & Environ("UserName") & "\Note\note.ini"
@@ -25,14 +25,14 @@ Public Class Note5_startUp
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        q += 2
-        ' Opacity reaches 1 at q = 100; ticks from there to 130 hold the splash fully visible
-        ' before the main window opens, about 65 ticks in all.
-        If q >= 130 Then
+        fadePercent += 2
+        ' Opacity reaches 1 at fadePercent = 100; ticks from there to 130 hold the splash fully
+        ' visible before the main window opens, about 65 ticks in all.
+        If fadePercent >= 130 Then
             Note5_Main.Show()
             Me.Close()
         Else
-            Me.Opacity = q / 100
+            Me.Opacity = fadePercent / 100
             Me.Refresh()
         End If
     End Sub
